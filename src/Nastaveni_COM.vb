@@ -1,0 +1,29 @@
+Imports System.IO
+
+Public Class Nastaveni_COM
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COM_set.Click
+        Dim memory As StreamWriter = New StreamWriter("art30.dat")
+        Dim nazev_portu As String = Jmeno_portu.Text
+        Dim baud_rate As String = BaudRate.Text
+
+        memory.WriteLine(nazev_portu)
+        memory.WriteLine(baud_rate)
+        memory.Close()
+
+        ' PortName cannot change while the port is open, so close first.
+        Form1.SerialPort1.Close()
+        Form1.SerialPort1.PortName = nazev_portu   'nazev_portu
+        ' CInt throws on non-numeric text, after the file is already saved.
+        Form1.SerialPort1.BaudRate = CInt(baud_rate)      'baud_rate
+
+        Form1.SerialPort1.Close()
+
+        Me.Hide()
+
+
+    End Sub
+End Class
