@@ -6,19 +6,19 @@ Public Class Nastaveni_COM
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COM_set.Click
-        Dim memory As StreamWriter = New StreamWriter("art30.dat")
         Dim nazev_portu As String = Jmeno_portu.Text
         Dim baud_rate As String = BaudRate.Text
-
-        memory.WriteLine(nazev_portu)
-        memory.WriteLine(baud_rate)
-        memory.Close()
 
         ' PortName cannot change while the port is open, so close first.
         Form1.SerialPort1.Close()
         Form1.SerialPort1.PortName = nazev_portu   'nazev_portu
-        ' CInt throws on non-numeric text, after the file is already saved.
+        ' CInt throws on non-numeric text, so the file is saved only after the port took both values.
         Form1.SerialPort1.BaudRate = CInt(baud_rate)      'baud_rate
+
+        Dim memory As StreamWriter = New StreamWriter("art30.dat")
+        memory.WriteLine(nazev_portu)
+        memory.WriteLine(baud_rate)
+        memory.Close()
 
         Form1.SerialPort1.Close()
 
