@@ -2,10 +2,10 @@ Imports System.IO
 
 Public Class Nastaveni_COM
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Nastaveni_COM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COM_set.Click
+    Private Sub COM_set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COM_set.Click
         Dim nazev_portu As String = Jmeno_portu.Text
         Dim baud_rate As String = BaudRate.Text
 
