@@ -11,9 +11,9 @@ Public Class Nastaveni_COM
 
         ' PortName cannot change while the port is open, so close first.
         Form1.SerialPort1.Close()
-        Form1.SerialPort1.PortName = nazev_portu   'nazev_portu
+        Form1.SerialPort1.PortName = nazev_portu
         ' CInt throws on non-numeric text, so the file is saved only after the port took both values.
-        Form1.SerialPort1.BaudRate = CInt(baud_rate)      'baud_rate
+        Form1.SerialPort1.BaudRate = CInt(baud_rate)
 
         Dim memory As StreamWriter = New StreamWriter("art30.dat")
         memory.WriteLine(nazev_portu)
